@@ -40,6 +40,11 @@ Partial Public Class frm_MK4_01
     '< 4 . EFX 편집 수정 = 외부에서 받은 경우의 처리 >
     Dim PI_현재받은숫자 As Integer = 0
 
+    'PI_Bit(value, n): bit n (1 to 4) of a value 0 to 15; column 0 is always 0
+    Dim PI_Bit(15, 4) As Integer
+    Dim PB_선택() As CheckBox                                                   ' PreSet_00 to PreSet_22
+    Dim LAB_Effectname() As Label
+
 #End Region
 
     Public Sub New()

@@ -44,6 +44,7 @@ Partial Public Class frm_MK4_01
         P_진행.Top = 233 : P_진행.Left = 229
         P_진행.BringToFront()
         P_Device_select.Top = 192 : P_Device_select.Left = 100
+        Device선택하기()
         cmb_outputdevice.Text = PS_Output_Device : cmb_inputdevice.Text = PS_input_Device
 
         MidiDeviceNameSet(PS_input_Device, PS_Output_Device)
@@ -149,6 +150,38 @@ Partial Public Class frm_MK4_01
         Input(1, PS_input_Device)
         Input(1, PS_Output_Device)
         FileClose(1)
+    End Sub
+    Sub 버턴초기화()
+        ' Item index = stored value, as the readers and handlers in frm_MK4_01.4.vb take them.
+        Dim k As Integer
+        Dim S_값(127) As Object
+
+        Cmb_midi_out.Items.AddRange(New Object() {"OUT", "Thru"})
+        For k = 1 To 16
+            CMB_receive_channel.Items.Add(CStr(k))
+            CMB_CC_channel.Items.Add(CStr(k))
+            cmb_Xpdl_channel.Items.Add(CStr(k))
+        Next
+        CMB_receive_channel.Items.Add("OMNI")
+
+        For k = 0 To 127
+            S_값(k) = CStr(k)
+        Next
+        For Each cmb As ComboBox In New ComboBox() {CMB_CC_Number, CMB_control_on_v, CMB_control_off_v, CMB_XPDL_global_number,
+                                                    CMB_XPDL_global_max_v, CMB_XPDL_global_min_v, cmb_pc1_number, cmb_pc2_number,
+                                                    cmb_pc3_number, cmb_pc4_number, cmb_pc5_number, cmb_pc6_number, cmb_Xpdl_number,
+                                                    cmb_Xpdl_Max_value, cmb_Xpdl_Min_value, cmb_Xpdl_Begin_value}
+            cmb.Items.AddRange(S_값)
+        Next
+
+        ' Set 1 to Set 9 are banks 350 to 358.
+        For k = 1 To 9
+            list_Set_list.Items.Add("Set " & CStr(k))
+        Next
+
+        For k = 0 To 22
+            PB_선택(k).Checked = False
+        Next
     End Sub
     Sub 화면초기화()
         CMB_control_off_v.Text = "0"

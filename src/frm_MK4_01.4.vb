@@ -304,6 +304,30 @@ Partial Public Class frm_MK4_01
 
     End Sub
 
+    Public Sub F스위치세팅하기(ByVal I As Integer)
+        ' The switch types are one value in row 364, column 17: bits 1 to 4 of PI_Bit are L5, L6,
+        ' F7 and F8, set for "Momentary" (item 1). Switches I to 3 are shown.
+        Dim CMB_스위치 As ComboBox() = {CMB_L5, CMB_L6, CMB_F7, CMB_F8}
+
+        For k As Integer = I To 3
+            CMB_스위치(k).SelectedIndex = PI_Bit(GI_Bank_date(364, 17), k + 1)
+        Next
+    End Sub
+
+    Private Sub CMB_스위치_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CMB_L5.SelectedIndexChanged, CMB_L6.SelectedIndexChanged, CMB_F7.SelectedIndexChanged, CMB_F8.SelectedIndexChanged
+        Dim k As Integer = Array.IndexOf(New ComboBox() {CMB_L5, CMB_L6, CMB_F7, CMB_F8}, sender)
+        Dim lb_temp As Integer
+
+        GI_현재선택_Preset_No = 364
+
+        ' Only this switch's bit changes.
+        lb_temp = GI_Bank_date(GI_현재선택_Preset_No, 17)
+        lb_temp = lb_temp - PI_Bit(lb_temp, k + 1) * (2 ^ k) + sender.SelectedIndex * (2 ^ k)
+
+        GI_Bank_date(GI_현재선택_Preset_No, 16) = 0
+        GI_Bank_date(GI_현재선택_Preset_No, 17) = lb_temp
+    End Sub
+
     Public Sub song리스트읽어오기()
         Dim lb_temp As Integer = 0
         Dim ln_temp As Integer = 0

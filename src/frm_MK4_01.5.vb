@@ -115,6 +115,27 @@ Partial Public Class frm_MK4_01
 
     End Sub
 
+    Private Sub Tim진행_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tim진행.Tick
+        BY_buff = MidiReadExGetResult()
+        PI_현재받은숫자 = BY_buff.Length
+
+        pro진행율.Maximum = 27010
+        pro진행율.Value = Math.Min(PI_현재받은숫자, 27010)
+        lab진행율.Text = CStr(PI_현재받은숫자) & " / 27010"
+        If PI_현재받은숫자 < 27010 Then Exit Sub
+
+        ' All 365 banks have come: they are laid out as openfile자료읽기 does for a good file.
+        Tim진행.Stop()
+        읽은Byte를배치하기()
+        기본화면setting()
+
+        Btn_send.Enabled = True
+        tab_메인.Enabled = True
+        btn_save_as.Enabled = True
+        MDL변수설정.PB_파일읽기 = True
+        P_진행.Visible = False
+    End Sub
+
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         BY_buff = MidiReadExGetResult()
 
@@ -563,6 +584,54 @@ Partial Public Class frm_MK4_01
 
     End Sub
 
+    Public Sub 해당악기설정하기(ByVal I As Integer)
+        ' I is a List_preset index: 0 is the global preset in bank 248, n is bank n - 1.
+        On Error Resume Next
+        Dim li_bank As Integer = I - 1
+        If I = 0 Then li_bank = 248
+
+        Dim k As Integer
+        Dim lb_temp As Integer
+        Dim s3 As String = ""
+
+        ' Effect boxes, four a column from column 10: box k is bit (k - 1) Mod 4 + 1.
+        For k = 1 To 22
+            PB_선택(k).Checked = (PI_Bit(GI_Bank_date(li_bank, 10 + (k - 1) \ 4), (k - 1) Mod 4 + 1) = 1)
+        Next
+
+        ' A high/low pair each from column 18, in the order of their handlers.
+        Dim CMB_설정 As ComboBox() = {cmb_pc1_number, cmb_pc2_number, cmb_pc3_number, cmb_pc4_number, cmb_pc5_number, cmb_pc6_number,
+                                      cmb_Xpdl_select, cmb_Xpdl_channel, cmb_Xpdl_number, cmb_Xpdl_Max_value, cmb_Xpdl_Min_value, cmb_Xpdl_Begin_value}
+        For k = 0 To 11
+            CMB_설정(k).SelectedIndex = GI_Bank_date(li_bank, 18 + k * 2) * 16 + GI_Bank_date(li_bank, 19 + k * 2)
+        Next
+
+        ' Title, with the character rule of Preset이름읽어오기.
+        For k = 0 To 15
+            lb_temp = GI_Bank_date(li_bank, 42 + k * 2) * 16 + GI_Bank_date(li_bank, 43 + k * 2)
+            If lb_temp > 30 And lb_temp < 123 Then s3 = s3 & Chr(lb_temp)
+        Next
+        txt_preset_title.Text = RTrim(s3)
+        lab입력갯수.Text = CStr(Len(txt_preset_title.Text)) & "/ 16 "
+
+    End Sub
+
+    Private Sub PreSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreSet_01.Click, PreSet_02.Click, PreSet_03.Click, PreSet_04.Click, PreSet_05.Click, PreSet_06.Click, PreSet_07.Click, PreSet_08.Click,
+                                                                                               PreSet_15.Click, PreSet_16.Click, PreSet_17.Click, PreSet_18.Click, PreSet_19.Click, PreSet_20.Click, PreSet_21.Click, PreSet_22.Click
+        GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+
+        ' The box's column holds four boxes: its value is written again from all of them.
+        Dim li_자리 As Integer = (Array.IndexOf(PB_선택, sender) - 1) \ 4
+        Dim lb_temp As Integer = 0
+
+        For k As Integer = li_자리 * 4 + 1 To Math.Min(li_자리 * 4 + 4, 22)
+            If PB_선택(k).Checked Then lb_temp = lb_temp + 2 ^ ((k - 1) Mod 4)
+        Next
+
+        GI_Bank_date(GI_현재선택_Preset_No, 10 + li_자리) = lb_temp
+    End Sub
+
     Public Sub 현재_song표시하기()
         '=================1.현제 Select 번호 속성선택  =================
         PI_선택된_songS_선택번호 = list_songs.SelectedIndex
@@ -788,6 +857,18 @@ Partial Public Class frm_MK4_01
         Rtext.Text = li_setup_byte
 
 
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        ' One bank, the one numbered in page, as Button2 dumps each bank.
+        Dim li_page As Integer = Val(page.Text)
+        Dim li_setup_byte As String = CStr(li_page) & " Page " & vbCrLf
+
+        For j As Integer = 1 To 74
+            li_setup_byte = li_setup_byte & CStr(j) & " : " & Hex(GI_Bank_date(li_page, j)) & "  "
+        Next
+
+        Rtext.Text = li_setup_byte & vbCrLf & vbCrLf
     End Sub
 #End Region
 End Class
