@@ -360,8 +360,8 @@ Partial Public Class frm_MK4_01
                 ' Str of a positive number has a leading space, hence Trim. Adding 100 forces
                 ' three digits, so Mid(..., 2, 2) always yields two digits. For example, row 251
                 ' gives "101" and the label "01".
-                list_songs.Items.Add(Mid(Trim(Str(100 + I_Temp - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + I_Temp - 250)), 2, 1))
-                list_available_songs.Items.Add(Mid(Trim(Str(100 + I_Temp - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + I_Temp - 250)), 2, 1))
+                list_songs.Items.Add(Mid(Trim(Str(100 + I_Temp - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + I_Temp - 250)), 2, 2))
+                list_available_songs.Items.Add(Mid(Trim(Str(100 + I_Temp - 250)), 2, 2) & " : " & "Song " & Mid(Trim(Str(100 + I_Temp - 250)), 2, 2))
             Else
 
                 list_songs.Items.Add(Mid(Trim(Str(100 + I_Temp - 250)), 2, 2) & " : " & Str_temp)
