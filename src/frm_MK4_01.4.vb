@@ -110,6 +110,7 @@ Partial Public Class frm_MK4_01
 
         program_change_channeL설정()
 
+        CMB_CC_List.Text = "CC 1"
         CMB_Control_change설정하기(0)
 
         XPDL세팅()

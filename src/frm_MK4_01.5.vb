@@ -589,6 +589,8 @@ Partial Public Class frm_MK4_01
         On Error Resume Next
         Dim li_bank As Integer = I - 1
         If I = 0 Then li_bank = 248
+        ' The combos' handlers write to the selected preset: it is the one shown.
+        List_preset.SelectedIndex = I
 
         Dim k As Integer
         Dim lb_temp As Integer

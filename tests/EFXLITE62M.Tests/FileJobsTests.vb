@@ -59,6 +59,20 @@ Public Class FileJobsTests
     End Sub
 
     <Fact>
+    Public Sub OpenAgain_WithAPresetAndACCPicked_KeepsTheNewFileAsItIs()
+        Dim second = MakeSyx(4, 19, 9, 4, 33, 3, 248, 19, 2, 248, 33, 5, 361, 11, 3, 361, 19, 7)
+        Using f = NewForm()
+            OpenFile(f, TempFile(MakeSyx()))
+            f.List_preset.SelectedIndex = 5
+            Raise(f.List_preset, "OnMouseClick", Mouse())
+            f.CMB_CC_List.SelectedIndex = 4
+            OpenFile(f, TempFile(second))
+
+            Assert.Equal(second, SaveAs(f))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GlobalSettings_SurviveSaveAsAndOpen()
         Dim f = NewForm()
         OpenFile(f, TempFile(MakeSyx()))
