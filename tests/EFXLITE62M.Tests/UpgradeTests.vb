@@ -52,7 +52,8 @@ Public Class UpgradeTests
 
     <Fact>
     Public Sub SameVersion_IsUpToDateAndNoProgramIsDownloaded()
-        StartServer("2.0.05")
+        'The same version as 2.0.05, compared as versions, not as text
+        StartServer("2.0.5")
         Assert.Contains("up to date", Upgrade())
         Assert.False(File.Exists(programFile))
     End Sub
