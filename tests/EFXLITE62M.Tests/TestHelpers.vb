@@ -10,12 +10,7 @@ Module TestHelpers
     'A 27010-byte dump: each bank F0 00 21 06 00 02 7F, bank number, 64 values, F7; then
     'bank, column (1 to 74), value triples.
     Function MakeSyx(ParamArray bank_column_value As Integer()) As Byte()
-        Dim bytes(27009) As Byte
-        For bank As Integer = 0 To 364
-            Dim header As Byte() = {&HF0, 0, &H21, 6, 0, 2, &H7F, CByte(bank \ 128), CByte(bank Mod 128)}
-            header.CopyTo(bytes, bank * 74)
-            bytes(bank * 74 + 73) = &HF7
-        Next
+        Dim bytes As Byte() = MidiPorts.BlankMemory()
         For k As Integer = 0 To bank_column_value.Length - 1 Step 3
             bytes(bank_column_value(k) * 74 + bank_column_value(k + 1) - 1) = CByte(bank_column_value(k + 2))
         Next
@@ -97,24 +92,31 @@ Module TestHelpers
 
 End Module
 
-'Answers the message boxes that come up, in order, and keeps their texts.
+'Answers the message boxes that come up, in order, and keeps their texts. A box is answered
+'again on each tick until it has closed.
 Class MessageBoxAnswers
     Public ReadOnly Texts As New List(Of String)
     Private ReadOnly answers As Queue(Of DialogResult)
     Private WithEvents timer As New Timer With {.Interval = 100}
     Private answered As Form
+    Private answer As DialogResult
 
     Sub New(ParamArray results As DialogResult())
         answers = New Queue(Of DialogResult)(results)
         timer.Start()
     End Sub
 
-    Private Sub Answer(sender As Object, e As EventArgs) Handles timer.Tick
+    Private Sub Answer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
         Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.GetType().Name = "MessageBoxForm")
-        If box Is Nothing OrElse box Is answered Then Return
-        answered = box
-        Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box)))
-        box.DialogResult = answers.Dequeue()
-        If answers.Count = 0 Then timer.Stop()
+        If box Is Nothing OrElse (box IsNot answered AndAlso answers.Count = 0) Then
+            If answers.Count = 0 Then timer.Stop()
+            Return
+        End If
+        If box IsNot answered Then
+            answered = box
+            answer = answers.Dequeue()
+            Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(box)))
+        End If
+        box.DialogResult = answer
     End Sub
 End Class
