@@ -1,4 +1,4 @@
-'Issue 2: start, Open, Save As, the Global Setting tab, names and assignments
+'Start, Open, Save As, the Global Setting tab, names and assignments
 Public Class FileJobsTests
 
     <Fact>
@@ -109,7 +109,7 @@ Public Class FileJobsTests
 
 End Class
 
-'Issue 2, job 5: names, slots and copies on the Preset, Songs and Setlists tabs
+'Names, slots and copies on the Preset, Songs and Setlists tabs
 Public Class NamesAndAssignmentsTests
 
     <Fact>

@@ -1,4 +1,4 @@
-'Issue 3: Read, Send and Device Select through the MIDI stand-in
+'Read, Send and Device Select through the MIDI stand-in
 Public Class MidiTests
     Implements IDisposable
 

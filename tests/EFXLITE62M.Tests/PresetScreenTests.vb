@@ -1,4 +1,4 @@
-'Issue 4: the Preset Setting tab, the switch types and the Dump tab's Button4
+'The Preset Setting tab, the switch types and the Dump tab's Button4
 Public Class PresetScreenTests
 
     Sub Pick(ByVal f As frm_MK4_01, ByVal index As Integer)

@@ -1,4 +1,4 @@
-'Issue 5: the upgrade check against the stand-in update server in stubs/
+'The upgrade check against the stand-in update server in stubs/
 Public Class UpgradeTests
     Implements IDisposable
 
