@@ -58,8 +58,9 @@ Partial Public Class frm_MK4_01
                                   PreSet_14, PreSet_15, PreSet_16, PreSet_17, PreSet_18, PreSet_19, PreSet_20,
                                   PreSet_21, PreSet_22}
 
-        LAB_Effectname = New Label() {LA_ef_01, LA_ef_02, LA_ef_03, LA_ef_04, LA_ef_05, LA_ef_06, LA_ef_07, LA_ef_08,
-                                      LA_ef_15, LA_ef_16, LA_ef_19, LA_ef_20, LA_ef_21, LA_ef_22}
+        LAB_Effectname = New Label() {Nothing, LA_ef_01, LA_ef_02, LA_ef_03, LA_ef_04, LA_ef_05, LA_ef_06, LA_ef_07, LA_ef_08,
+                                      Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
+                                      LA_ef_15, LA_ef_16, LA_ef_17, LA_ef_18, LA_ef_19, LA_ef_20, LA_ef_21, LA_ef_22}
 
         버턴초기화()
 
@@ -115,6 +116,7 @@ Partial Public Class frm_MK4_01
 
         Catch ex As Exception
             FileClose(1)
+            MsgBox("Cannot write file to disk. Original error: " & ex.Message)
         End Try
 
 
@@ -133,7 +135,8 @@ Partial Public Class frm_MK4_01
             Do
                 Input(1, strnames)
                 Input(1, strname설명)
-                If strnames <> "" Then PS_Effect_name(i) = strnames : LAB_Effectname(i).Text = strnames
+                ' Slot i's label is LAB_Effectname(i); slots 9 to 14 and 23 to 28 have none.
+                If strnames <> "" Then PS_Effect_name(i) = strnames : If i <= 22 AndAlso LAB_Effectname(i) IsNot Nothing Then LAB_Effectname(i).Text = strnames
                 If strname설명 <> "" Then PS_Effect_설명(i) = strname설명
                 i = i + 1
             Loop Until i > 28
