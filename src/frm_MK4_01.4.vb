@@ -152,7 +152,7 @@ Partial Public Class frm_MK4_01
         Next
 
         ' Copy songs List..............
-        For I_Temp As Integer = 1 To 99
+        For I_Temp As Integer = 0 To 98
             SongCopy.Items.Add("Copy To " & list_songs.Items(I_Temp))
         Next
 
@@ -388,9 +388,9 @@ Partial Public Class frm_MK4_01
 
         For I_Temp As Integer = 0 To 3
             lb_temp = GI_Bank_date(I_해당Bank_number_temp, 10 + I_Temp * 2)
-            ln_temp = GI_Bank_date(I_해당Bank_number_temp, 10 + I_Temp * 2)
+            ln_temp = GI_Bank_date(I_해당Bank_number_temp, 11 + I_Temp * 2)
 
-            List_Preset_in_song.Items.Add(list_available_preset.Items(PI_선택된Available_Preset_선택번호))
+            List_Preset_in_song.Items.Add(list_available_preset.Items(lb_temp * 16 + ln_temp))
 
         Next
 

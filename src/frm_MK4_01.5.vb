@@ -17,8 +17,8 @@ Partial Public Class frm_MK4_01
 
         Dim i As Integer = 0
         Dim j As Integer = 0
-        i = GI_Bank_date(GI_현재선택_Preset_No, 10 + (PI_선택된_Preset_in_the_Song_선택번호 - 1) * 2)
-        j = GI_Bank_date(GI_현재선택_Preset_No, 11 + (PI_선택된_Preset_in_the_Song_선택번호 - 1) * 2)
+        i = GI_Bank_date(GI_현재선택_Preset_No, 10 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
+        j = GI_Bank_date(GI_현재선택_Preset_No, 11 + PI_선택된_Preset_in_the_Song_선택번호 * 2)
         ' The +1 turns the 0-based bank number into a List_preset index, because List_preset has
         ' the global preset at position 0.
         PI_선택된Available_Preset_선택번호 = i * 16 + j + 1
@@ -239,6 +239,8 @@ Partial Public Class frm_MK4_01
         Dim BY_file_read() As Byte
         Dim s As String
         Dim ii As Integer = 0
+        ' What was loaded before, put back if the file is refused.
+        Dim GI_읽기전 As Integer(,) = GI_Bank_date.Clone()
 
         ' This copy is kept only so the header can be checked after the loop.
         ReDim BY_file_read(27009 + 1)
@@ -247,6 +249,8 @@ Partial Public Class frm_MK4_01
         PI_Mem_count = 1
         ' File number 1 is also used by Device저장하기, so the two must not be open at the same time.
         FileOpen(1, S_filename, OpenMode.Binary)
+        ' A file shorter than 27010 bytes is refused before anything is read from it.
+        If LOF(1) < 27010 Then FileClose(1) : MsgBox("읽을 수 있는 파일이 아닙니다") : Return
         For ii = 0 To 27009
             FileGet(1, sz)
             GI_Bank_date(PI_bank, PI_Mem_count) = sz
@@ -271,8 +275,7 @@ Partial Public Class frm_MK4_01
 
         ' Only the first seven bytes are checked: 240 is the SysEx start byte and the rest must
         ' match the unit's header exactly. The file bytes have already been copied into
-        ' GI_Bank_date above, so a rejected file still replaces the data in memory; only the edit
-        ' controls are left as they were.
+        ' GI_Bank_date above, so a rejected file has the data loaded before put back.
         If BY_file_read(0) = 240 And BY_file_read(1) = 0 And BY_file_read(2) = 33 And BY_file_read(3) = 6 And BY_file_read(4) = 0 And BY_file_read(5) = 2 And BY_file_read(6) = 127 Then
 
             Btn_send.Enabled = True
@@ -281,6 +284,7 @@ Partial Public Class frm_MK4_01
             MDL변수설정.PB_파일읽기 = True
         Else
             MDL변수설정.PB_파일읽기 = False
+            GI_Bank_date = GI_읽기전
 
             MsgBox("읽을 수 있는 파일이 아닙니다")
             Return
@@ -430,10 +434,12 @@ Partial Public Class frm_MK4_01
 
 
         Dim i As Integer
+        Dim li_bank As Integer = PI_LIST_Bank_NO - 1
+        If li_bank < 0 Then li_bank = 248
         For i = 10 To 73
-            ' List_preset index n is bank n−1. Only indices 10..73 are copied, so indices 1..9 of
-            ' the target bank are kept.
-            GI_Bank_date(PI_Copy_Item_NO - 1, i) = GI_Bank_date(PI_LIST_Bank_NO - 1, i)
+            ' List_preset index n is bank n−1, and index 0 is the global preset in bank 248. Only
+            ' indices 10..73 are copied, so indices 1..9 of the target bank are kept.
+            GI_Bank_date(PI_Copy_Item_NO - 1, i) = GI_Bank_date(li_bank, i)
         Next i
 
 
@@ -477,14 +483,14 @@ Partial Public Class frm_MK4_01
         Dim li_yes_no As Integer
         Dim s As String
         PS_Copy_song_item = e.ClickedItem.ToString
-        ' The menu is built from list_songs items 1..99, so menu position 0 is song 1. The +1
-        ' turns the position into a list_songs index, and song 0 is never a target.
-        PI_Copy_song_item_no = e.ClickedItem.Owner.Items.IndexOf(e.ClickedItem) + 1
+        ' The menu is built from list_songs items 0..98, so the menu position is the list_songs
+        ' index.
+        PI_Copy_song_item_no = e.ClickedItem.Owner.Items.IndexOf(e.ClickedItem)
 
         SongCopy.Hide()
         li_yes_no = MsgBox("Recovery is not possible   [" & list_songs.Items(PI_선택된_songS_선택번호) & "]   copy to  [" & list_songs.Items(PI_Copy_song_item_no) & "] ", MsgBoxStyle.YesNo)
         If li_yes_no <> vbYes Then Exit Sub
-        If PI_Copy_song_item_no <= 0 Then Exit Sub
+        If PI_Copy_song_item_no < 0 Then Exit Sub
 
 
         Dim i As Integer
@@ -519,7 +525,7 @@ Partial Public Class frm_MK4_01
         ' The menu is rebuilt so the target appears with its copied name.
         SongCopy.Items.Clear()
 
-        For i = 1 To 99
+        For i = 0 To 98
             SongCopy.Items.Add("Copy To " & list_songs.Items(i))
         Next
 
@@ -724,6 +730,7 @@ Partial Public Class frm_MK4_01
 
     Public Sub SOng_이름쓰기()
         ' Songs are addressed from bank 251 by their list_songs index.
+        If list_songs.SelectedIndex < 0 Then Exit Sub
         GI_현재선택_Preset_No = list_songs.SelectedIndex + 251
         Dim si_내용 As String
         Dim sz1 As Integer, sz2 As Integer, sz4 As Integer
@@ -752,7 +759,7 @@ Partial Public Class frm_MK4_01
 
         '현재 set list가 설정된경우 다시보여준다. 
         PI_선택된_set_list_번호 = list_Set_list.SelectedIndex
-        선택된Set의_내용보여주기(PI_선택된_set_list_번호)
+        If PI_선택된_set_list_번호 > -1 Then 선택된Set의_내용보여주기(PI_선택된_set_list_번호)
 
     End Sub
 
@@ -760,6 +767,7 @@ Partial Public Class frm_MK4_01
         Dim si_내용 As String
         Dim sz1 As Integer, sz2 As Integer, sz4 As Integer
 
+        If List_preset.SelectedIndex < 0 Then Exit Sub
         GI_현재선택_Preset_No = List_preset.SelectedIndex
         ' List_preset item 0 is the global preset in bank 248; item n is bank n−1.
         If GI_현재선택_Preset_No = 0 Then

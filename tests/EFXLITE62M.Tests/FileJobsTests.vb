@@ -36,16 +36,21 @@ Public Class FileJobsTests
     End Sub
 
     <Fact>
-    Public Sub Open_FileWithAnotherHeader_IsRefused()
+    Public Sub Open_FileWithAnotherHeaderOrTooShort_IsRefusedAndKeepsWhatWasLoaded()
+        Dim good = MakeSyx(NameValues(0, "CLEAN"))
         Dim bytes = MakeSyx()
         bytes(2) = &H22
         Using f = NewForm()
-            Dim boxes As New MessageBoxAnswers(DialogResult.OK)
-            f.openfile자료읽기(TempFile(bytes))
+            OpenFile(f, TempFile(good))
+            Dim boxes As New MessageBoxAnswers(DialogResult.OK, DialogResult.OK)
+            OpenFile(f, TempFile(bytes))
+            OpenFile(f, TempFile(MakeSyx().Take(740).ToArray()))
 
-            Assert.Equal({"읽을 수 있는 파일이 아닙니다"}, boxes.Texts)
-            Assert.False(MDL변수설정.PB_파일읽기)
-            Assert.False(f.Btn_send.Enabled Or f.btn_save_as.Enabled)
+            Assert.Equal({"읽을 수 있는 파일이 아닙니다", "읽을 수 있는 파일이 아닙니다"}, boxes.Texts)
+            Assert.Equal("1 : CLEAN", f.List_preset.Items(1))
+            Assert.Equal(good, SaveAs(f))
+            OpenFile(f, TempFile(MakeSyx()))
+            Assert.Equal(MakeSyx(), SaveAs(f))
         End Using
     End Sub
 
@@ -146,6 +151,8 @@ Public Class NamesAndAssignmentsTests
 
         Assert.Equal("37: WAH", f.List_Preset_in_song.Items(2))
         Assert.Equal("05 : Song 05", f.list_song_set_list.Items(31))
+        f.Song리스트표시하기(4)
+        Assert.Equal({"1: ", "1: ", "37: WAH", "1: "}, f.List_Preset_in_song.Items.Cast(Of String).ToArray())
         Using f2 = Reopened(f)
             f2.list_songs.SelectedIndex = 4
             Raise(f2.list_songs, "OnMouseClick", Mouse())
@@ -175,31 +182,55 @@ Public Class NamesAndAssignmentsTests
     End Sub
 
     <Fact>
+    Public Sub Titles_TypedWithNoPresetSongOrSetPicked_ChangeOnlyWhatIsPicked()
+        Using f = NewForm()
+            OpenFile(f, TempFile(MakeSyx()))
+            f.list_Set_list.SelectedIndex = -1
+            f.list_songs.SelectedIndex = 98
+            TypeInto(f.txt_song_title, "zebra")
+            Assert.Equal("99 : zebra", f.list_songs.Items(98))
+            f.List_preset.SelectedIndex = -1
+            f.list_songs.SelectedIndex = -1
+            TypeInto(f.txt_preset_title, "LEAD")
+            TypeInto(f.txt_song_title, "Encore")
+
+            Assert.Equal(MakeSyx(NameValues(349, "zebra" & Space(11))), SaveAs(f))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CopyMenus_CopyAPresetAndASong()
         Dim values As New List(Of Integer)(NameValues(1, "SOLO"))
         values.AddRange({1, 10, 7, 1, 19, 3})
         values.AddRange(NameValues(253, "BALLAD"))
         values.AddRange({253, 11, 5})
+        values.AddRange(NameValues(248, "GLOBAL"))
         Dim f = NewForm()
         OpenFile(f, TempFile(MakeSyx(values.ToArray())))
 
         'Preset 2 (bank 1) to preset 10 (bank 9)
         f.List_preset.SelectedIndex = 2
         Raise(f.List_preset, "OnMouseClick", Mouse())
-        Dim boxes As New MessageBoxAnswers(DialogResult.Yes, DialogResult.Yes)
+        Dim boxes As New MessageBoxAnswers(DialogResult.Yes, DialogResult.Yes, DialogResult.Yes)
         Raise(f.BankCopy, "OnItemClicked", New ToolStripItemClickedEventArgs(f.BankCopy.Items(10)))
-        'Song 03 (bank 253) to song 07 (bank 257)
+        'The global preset (bank 248) to preset 11 (bank 10)
+        f.List_preset.SelectedIndex = 0
+        Raise(f.List_preset, "OnMouseClick", Mouse())
+        Raise(f.BankCopy, "OnItemClicked", New ToolStripItemClickedEventArgs(f.BankCopy.Items(11)))
+        'Song 03 (bank 253) to song 01 (bank 251), the first entry of the menu
         f.list_songs.SelectedIndex = 2
         Raise(f.list_songs, "OnMouseClick", Mouse())
-        Raise(f.SongCopy, "OnItemClicked", New ToolStripItemClickedEventArgs(f.SongCopy.Items(5)))
+        Raise(f.SongCopy, "OnItemClicked", New ToolStripItemClickedEventArgs(f.SongCopy.Items(0)))
 
-        Assert.Equal(2, boxes.Texts.Count)
+        Assert.Equal(3, boxes.Texts.Count)
         Assert.Equal("10 : SOLO", f.List_preset.Items(10))
         Using f2 = Reopened(f)
             Assert.Equal("10 : SOLO", f2.List_preset.Items(10))
             Assert.Equal({7, 3}, {MDL변수설정.GI_Bank_date(9, 10), MDL변수설정.GI_Bank_date(9, 19)})
-            Assert.Equal("07 : BALLAD", f2.list_songs.Items(6))
-            Assert.Equal(5, MDL변수설정.GI_Bank_date(257, 11))
+            Assert.Equal("11 : GLOBAL", f2.List_preset.Items(11))
+            Assert.Equal("01 : BALLAD", f2.list_songs.Items(0))
+            Assert.Equal(5, MDL변수설정.GI_Bank_date(251, 11))
+            Assert.Equal(99, f2.SongCopy.Items.Count)
         End Using
     End Sub
 
