@@ -155,7 +155,7 @@ Partial Public Class frm_MK4_01
         FileClose(1)
     End Sub
     Sub 버턴초기화()
-        ' Item index = stored value, as the readers and handlers in frm_MK4_01.4.vb take them.
+        ' Item index = stored value, as the readers and handlers in frm_MK4_01.Settings.vb take them.
         Dim k As Integer
         Dim S_값(127) As Object
 
