@@ -1,10 +1,6 @@
 Option Explicit On
 Option Strict OFF
 
-Imports System.Data.SqlClient
-Imports System.Text.Encoding
-
-
 Partial Public Class frm_MK4_01
     Inherits System.Windows.Forms.Form
 

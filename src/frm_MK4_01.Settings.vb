@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.IO.Ports
 
 Partial Public Class frm_MK4_01
     Inherits System.Windows.Forms.Form

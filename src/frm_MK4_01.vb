@@ -1,11 +1,3 @@
-Imports Microsoft.Office.Interop
-Imports Microsoft.Office.Interop.Excel
-Imports System.Drawing.Printing
-Imports System.Threading
-Imports System.Runtime.InteropServices
-Imports System.Web
-Imports System.Web.HttpUtility
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_MK4_01
     Inherits System.Windows.Forms.Form
