@@ -335,8 +335,8 @@ Partial Public Class frm_MK4_01
         ' Bank 248 holds the global preset. It becomes item 0 of List_preset only, so for every
         ' later item the list_available_preset index is the List_preset index − 1.
         For ii = 0 To 15
-            i = GI_Bank_date(248, 42 + ii * 2)
-            j = GI_Bank_date(248, 43 + ii * 2)
+            i = GI_Bank_date(PI_Global_Bank_NO, 42 + ii * 2)
+            j = GI_Bank_date(PI_Global_Bank_NO, 43 + ii * 2)
 
             ' A name is 16 characters at indices 42..73, one character per nibble pair. Codes
             ' outside 31..122 are dropped rather than replaced, so a shown name can be shorter
@@ -350,7 +350,7 @@ Partial Public Class frm_MK4_01
         Next
 
         List_preset.Items.Add(Trim(Str(0)) & ": " & s3)
-        For i = 0 To 247
+        For i = 0 To PI_Bank_COUNT - 1
             s3 = ""
 
             For j = 0 To 15
@@ -435,7 +435,7 @@ Partial Public Class frm_MK4_01
 
         Dim i As Integer
         Dim li_bank As Integer = PI_LIST_Bank_NO - 1
-        If li_bank < 0 Then li_bank = 248
+        If li_bank < 0 Then li_bank = PI_Global_Bank_NO
         For i = 10 To 73
             ' List_preset index n is bank n−1, and index 0 is the global preset in bank 248. Only
             ' indices 10..73 are copied, so indices 1..9 of the target bank are kept.
@@ -469,7 +469,7 @@ Partial Public Class frm_MK4_01
 
         BankCopy.Items.Clear()
 
-        For i = 0 To 248
+        For i = 0 To PI_Bank_COUNT
             BankCopy.Items.Add("Copy To " & List_preset.Items(i))
         Next
 
@@ -594,7 +594,7 @@ Partial Public Class frm_MK4_01
         ' I is a List_preset index: 0 is the global preset in bank 248, n is bank n - 1.
         On Error Resume Next
         Dim li_bank As Integer = I - 1
-        If I = 0 Then li_bank = 248
+        If I = 0 Then li_bank = PI_Global_Bank_NO
         ' The combos' handlers write to the selected preset: it is the one shown.
         List_preset.SelectedIndex = I
 
@@ -627,7 +627,7 @@ Partial Public Class frm_MK4_01
     Private Sub PreSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PreSet_01.Click, PreSet_02.Click, PreSet_03.Click, PreSet_04.Click, PreSet_05.Click, PreSet_06.Click, PreSet_07.Click, PreSet_08.Click,
                                                                                                PreSet_15.Click, PreSet_16.Click, PreSet_17.Click, PreSet_18.Click, PreSet_19.Click, PreSet_20.Click, PreSet_21.Click, PreSet_22.Click
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         ' The box's column holds four boxes: its value is written again from all of them.
         Dim li_자리 As Integer = (Array.IndexOf(PB_선택, sender) - 1) \ 4
@@ -771,7 +771,7 @@ Partial Public Class frm_MK4_01
         GI_현재선택_Preset_No = List_preset.SelectedIndex
         ' List_preset item 0 is the global preset in bank 248; item n is bank n−1.
         If GI_현재선택_Preset_No = 0 Then
-            GI_현재선택_Preset_No = 248
+            GI_현재선택_Preset_No = PI_Global_Bank_NO
         Else
             GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
         End If

@@ -146,7 +146,7 @@ Partial Public Class frm_MK4_01
 
         ' This needs List_preset to hold at least 249 entries and list_songs to be filled.
         ' Preset이름읽어오기 and song리스트읽어오기 must therefore run before these loops.
-        For I_Temp As Integer = 0 To 248
+        For I_Temp As Integer = 0 To PI_Bank_COUNT
             BankCopy.Items.Add("Copy To " & List_preset.Items(I_Temp))
         Next
 
@@ -678,7 +678,7 @@ Partial Public Class frm_MK4_01
         ' 4, and index 0 wraps to row 248. Every per-preset handler below repeats this mapping, so
         ' change them together.
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -699,7 +699,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_pc2_number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_pc2_number.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -721,7 +721,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_pc3_number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_pc3_number.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -742,7 +742,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_pc4_number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_pc4_number.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -763,7 +763,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_pc5_number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_pc5_number.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -784,7 +784,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_pc6_number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_pc6_number.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -805,7 +805,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_Xpdl_select_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Xpdl_select.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -826,7 +826,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_Xpdl_channel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Xpdl_channel.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -847,7 +847,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_Xpdl_number_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Xpdl_number.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -868,7 +868,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_Xpdl_Max_value_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Xpdl_Max_value.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -889,7 +889,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_Xpdl_Min_value_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Xpdl_Min_value.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer
@@ -910,7 +910,7 @@ Partial Public Class frm_MK4_01
 
     Private Sub cmb_Xpdl_Begin_value_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Xpdl_Begin_value.SelectedIndexChanged
         GI_현재선택_Preset_No = List_preset.SelectedIndex - 1
-        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = 248
+        If GI_현재선택_Preset_No < 0 Then GI_현재선택_Preset_No = PI_Global_Bank_NO
 
         Dim lb_temp As Integer
         Dim lb_high As Integer

@@ -39,13 +39,8 @@ Partial Public Class frm_MK4_01
     Friend WithEvents CMB_L5 As System.Windows.Forms.ComboBox
     Friend WithEvents CMB_L6 As System.Windows.Forms.ComboBox
 
-
-  
-    ''' <summary>
-    ''' Both constants are typed Integer from the literal and hold the same value, but they are
-    ''' independent: changing one leaves the other at 248.
-    ''' </summary>
+    ' Presets are banks 0 to PI_Bank_COUNT - 1; the global preset is the bank after them.
     Const PI_Bank_COUNT = 248
-    Const PI_Global_Bank_COUNT = 248
+    Const PI_Global_Bank_NO = 248
 
 End Class
