@@ -378,7 +378,7 @@ Partial Public Class frm_MK4_01
         Call mdlMidi.MidiDeviceNameSet(cmb_inputdevice.Text, Cmb_midi_out.Text)
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_midi_포트설정.Click
+    Private Sub btn_midi_포트설정_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_midi_포트설정.Click
         P_Device_select.Visible = False
 
         mdlMidi.MidiDeviceNameSet(cmb_inputdevice.Text, cmb_outputdevice.Text)
@@ -724,11 +724,11 @@ Partial Public Class frm_MK4_01
 
 
         S입력갯수.Text = CStr(Len(txt_song_title.Text)) & "/ 16 "
-        SOng_이름쓰기()
+        Song_이름쓰기()
 
     End Sub
 
-    Public Sub SOng_이름쓰기()
+    Public Sub Song_이름쓰기()
         ' Songs are addressed from bank 251 by their list_songs index.
         If list_songs.SelectedIndex < 0 Then Exit Sub
         GI_현재선택_Preset_No = list_songs.SelectedIndex + 251

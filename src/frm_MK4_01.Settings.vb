@@ -377,12 +377,12 @@ Partial Public Class frm_MK4_01
     '################################################################################
     '################################################################################
     '################################################################################
-    Public Sub Song리스트표시하기(ByVal I_Song_pgae As Integer)
+    Public Sub Song리스트표시하기(ByVal I_Song_page As Integer)
 
         Dim lb_temp As Integer = 0
         Dim ln_temp As Integer = 0
 
-        Dim I_해당Bank_number_temp As Integer = 251 + I_Song_pgae
+        Dim I_해당Bank_number_temp As Integer = 251 + I_Song_page
         List_Preset_in_song.Items.Clear()
 
         For I_Temp As Integer = 0 To 3
@@ -633,7 +633,7 @@ Partial Public Class frm_MK4_01
         GI_Bank_date(GI_현재선택_Preset_No, 11) = lb_low
     End Sub
 
-    Private Sub CMB_Util_popping_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CMB_Util_Lick_less.SelectedIndexChanged
+    Private Sub CMB_Util_Lick_less_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CMB_Util_Lick_less.SelectedIndexChanged
         Dim lb_temp As Integer
         Dim lb_high As Integer
         Dim lb_low As Integer

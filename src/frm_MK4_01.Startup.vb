@@ -121,7 +121,7 @@ Partial Public Class frm_MK4_01
 
 
     End Sub
-    Sub Effcet_이름읽어오기()
+    Sub Effect_이름읽어오기()
 
         Dim i As Integer
         Dim strnames As String = ""

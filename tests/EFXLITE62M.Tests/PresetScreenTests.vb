@@ -82,7 +82,7 @@ Public Class PresetScreenTests
         File.WriteAllLines(effectFile, Enumerable.Range(1, 28).Select(Function(k) """FX" & k & """,""Slot " & k & """"))
         Try
             Using f = NewForm()
-                f.Effcet_이름읽어오기()
+                f.Effect_이름읽어오기()
                 Assert.Equal({"FX1", "FX8", "FX15", "FX17", "FX18", "FX22"}, {f.LA_ef_01.Text, f.LA_ef_08.Text, f.LA_ef_15.Text, f.LA_ef_17.Text, f.LA_ef_18.Text, f.LA_ef_22.Text})
             End Using
         Finally
