@@ -74,9 +74,6 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Private Sub list_available_songs_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles list_available_songs.MouseDoubleClick
-        Dim I As Integer
-
-        I = list_available_songs.SelectedIndex
         '=================3. 더블클릭 바꾸기 =================
         If list_song_set_list.SelectedIndex > -1 Then
             ' A slot in the set must be selected. The set is the one chosen in list_Set_list.
@@ -237,7 +234,6 @@ Partial Public Class frm_MK4_01
 
         Dim sz As Byte
         Dim BY_file_read() As Byte
-        Dim s As String
         Dim ii As Integer = 0
         ' What was loaded before, put back if the file is refused.
         Dim GI_읽기전 As Integer(,) = GI_Bank_date.Clone()
@@ -255,8 +251,6 @@ Partial Public Class frm_MK4_01
             FileGet(1, sz)
             GI_Bank_date(PI_bank, PI_Mem_count) = sz
             BY_file_read(ii) = sz
-
-            s = Hex(sz)
 
             PI_Mem_count = PI_Mem_count + 1
             If PI_Mem_count > 74 Then
@@ -445,7 +439,7 @@ Partial Public Class frm_MK4_01
 
         Dim s As String
         Dim s2 As String
-        Dim c1 As Integer, C2 As Integer, sz4 As Integer
+        Dim c1 As Integer, C2 As Integer
 
         s = ""
         For jj = 0 To 15
@@ -502,7 +496,7 @@ Partial Public Class frm_MK4_01
 
         'preseet 이름을 카피 한다 
         Dim s2 As String
-        Dim c1 As Integer, C2 As Integer, sz4 As Integer
+        Dim c1 As Integer, C2 As Integer
 
         s = ""
         For jj = 0 To 15
@@ -838,11 +832,8 @@ Partial Public Class frm_MK4_01
 
     Private Sub Button2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
-        Dim li_page As Integer
         Dim li_setup_byte As String
 
-
-        li_page = Val(page.Text)
         Dim i As Integer
         Dim j As Integer
 

@@ -930,9 +930,6 @@ Partial Public Class frm_MK4_01
     End Sub
 
     Private Sub list_available_preset_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles list_available_preset.MouseDoubleClick
-        Dim lb_temp As Integer
-
-        lb_temp = list_available_preset.SelectedIndex
         ' A slot in List_Preset_in_song must be selected first. Without one, nothing is written
         ' and the user is warned.
         If List_Preset_in_song.SelectedIndex > -1 Then
