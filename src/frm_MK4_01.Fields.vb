@@ -7,15 +7,12 @@ Partial Public Class frm_MK4_01
 #Region "Global  변수 PART"
     Private PS_input_Device As String = ""                                     '인풋 디브아스명
     Private PS_Output_Device As String = ""                                    ' 아웃풋 디바이스명
-    '6. 작동시키기                                                              ' 유지
-    Private PB_기본폼이정렬이되었는가 As Boolean = False                        ' 유지
+    '6. 작동시키기
+    Private PB_기본폼이정렬이되었는가 As Boolean = False
 
-    ''' <summary>
-    ''' An upper bound of 28 gives 29 slots, indexes 0 to 28, and the description array below has
-    ''' the same size.
-    ''' </summary>
-    Dim PS_Effect_name(28) As String                                           ' 유지
-    Dim PS_Effect_설명(28) As String                                            ' 유지
+    ' Names and descriptions of effect slots 1 to 28, as Effect.dat holds them
+    Dim PS_Effect_name(28) As String
+    Dim PS_Effect_설명(28) As String
 
     Private PI_선택된_songS_선택번호 As Integer = 0
     Private PI_선택된_Preset_in_the_Song_선택번호 As Integer = 0
